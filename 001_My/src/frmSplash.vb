@@ -8,6 +8,21 @@ Public NotInheritable Class frmSplash
     End Sub
 
 #Region "Form Events"
+    Private Sub frmSplash_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        lblYear.Text = Calendar88.GetNowYear()
+        InitData()
+        __contex_menu = New ContextMenu()
+        __contex_menu.MenuItems.Add("نمایش تقویم", AddressOf Context_ShowCalendar)
+        __contex_menu.MenuItems.Add("رویدادهای امروز", AddressOf Context_ShowTodayEvents)
+        __contex_menu.MenuItems.Add("رویدادهای فردا", AddressOf Context_ShowTomorrowEvents)
+        __contex_menu.MenuItems.Add("رویدادهای دیروز", AddressOf Context_ShowYesterdayEvents)
+        __contex_menu.MenuItems.Add("دفترچه تلفن", AddressOf Context_ShowPhonebook)
+        __contex_menu.MenuItems.Add("درباره", AddressOf Context_About)
+        __contex_menu.MenuItems.Add("خروج", AddressOf Context_End)
+        __notify_icon = New NotifyIcon(components) With {.Icon = My.Resources.Calendar1, _
+                                                         .ContextMenu = __contex_menu, _
+                                                         .Visible = True}
+    End Sub
     Private Sub splash_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
         StartMain()
     End Sub
@@ -70,7 +85,7 @@ Public NotInheritable Class frmSplash
         Dim pers As New System.Globalization.PersianCalendar()
         Dim month As Integer = pers.GetMonth(theDay)
         Dim dayOfMonth As Integer = pers.GetDayOfMonth(theDay)
-        Return cal(month, dayOfMonth)
+        Return cal.Days(month, dayOfMonth)
     End Function
 #End Region
 
@@ -134,7 +149,7 @@ Public NotInheritable Class frmSplash
             Dim s As New ProcessStartInfo(APP_PATH & "\PhoneBook.exe", "-nologo")
             Process.Start(s)
         Catch ex As Exception
-            xMessageBox.Show("اجرای برنامه دفترچه تلفن با خطا مواجه گردید" & vbCrLf & "امکان رفع مشکل با نصب مجدد برنامه وجود دارد", xMessageBox.Buttons.Ok, xMessageBox.Icons.Error, "خطا")
+            xMessageBox.Show("اجرای برنامه دفترچه تلفن با خطا مواجه گردید" & vbCrLf & "امکان رفع مشکل با نصب مجدد برنامه وجود دارد", xMessageBox.Buttons.OKOnly, xMessageBox.Icons.Critical, "خطا")
         End Try
     End Sub
     Private Sub Context_ShowTodayEvents()

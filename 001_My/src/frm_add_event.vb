@@ -20,7 +20,7 @@ Public Class frm_add_event
             Dim theCalendar As Calendar88 = Calendar88.Load(DATA_PATH)
             ' Look the day up again in the freshly loaded calendar by its Georgian date, so the
             ' note is added to the instance that gets saved rather than to the one passed in.
-            Dim theDay As DayClass = theCalendar.Item(_the_day.GeorgianDate)
+            Dim theDay As DayClass = theCalendar.Days(_the_day.GeorgianDate)
             theDay.Events.Add( _
              New EventClass() With _
              {.Title = txt_title.Text.Trim, _
