@@ -51,6 +51,10 @@ Friend Module Helpers
         Return MAIN_FORM
     End Function
 
+    Friend Function VisibleButtons(f As Form) As String()
+        Return f.Controls.OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n).ToArray()
+    End Function
+
     Friend Function Control(Of T As Control)(f As Form, name As String) As T
         Return CType(f.Controls.Find(name, True)(0), T)
     End Function

@@ -9,7 +9,7 @@ Public Class MessageBoxTests
                        (xMessageBox.Buttons.RetryCancel, "btn_cancel btn_retry", "btn_retry", MsgBoxResult.Retry)}
             Dim shown As String = Nothing, title As String = Nothing, image As Image = Nothing
             WhenShown("frm_MessageBox", Sub(f)
-                                            shown = String.Join(" ", f.Controls.OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n))
+                                            shown = String.Join(" ", VisibleButtons(f))
                                             title = f.Text
                                             image = Control(Of PictureBox)(f, "pic_icon").Image
                                             Control(Of Button)(f, c.Item3).PerformClick()

@@ -15,7 +15,7 @@ Public Class TrayTests
         DATA_PATH = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())
         Dim buttons As String() = Nothing
         WhenShown("frm_MessageBox", Sub(f)
-                                        buttons = f.Controls.OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Name).OrderBy(Function(n) n).ToArray()
+                                        buttons = VisibleButtons(f)
                                         Control(Of Button)(f, "btn_ok").PerformClick()
                                     End Sub)
         StartSplash()
@@ -71,7 +71,7 @@ Public Class TrayTests
         Dim title As String = Nothing, buttons As String() = Nothing
         WhenShown("frm_MessageBox", Sub(f)
                                         title = f.Text
-                                        buttons = f.Controls.OfType(Of Button)().Where(Function(b) b.Visible).Select(Function(b) b.Name).ToArray()
+                                        buttons = VisibleButtons(f)
                                         Control(Of Button)(f, "btn_ok").PerformClick()
                                     End Sub)
         ClickMenu(splash, "دفترچه تلفن")
