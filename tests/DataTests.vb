@@ -16,7 +16,7 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub SaveAndLoadRoundTripEventsAndMissingFileGivesNothing()
+    Public Sub SaveAndLoadRoundTripEventsMissingFileGivesNothingAndAFailedSaveThrows()
         Dim cal As Calendar88 = NewDataFile()
         cal.Days(New Date(2026, 5, 1)).Events.Add(New EventClass With {.Title = "x", .Remind = True, .ForeColor = Color.Red.ToArgb})
         cal.Save(DATA_PATH)
@@ -26,6 +26,7 @@ Public Class DataTests
         Assert.Equal(Color.Red.ToArgb, evt.ForeColor)
         Assert.Equal(Color.White.ToArgb, evt.BackColor)
         Assert.Null(Calendar88.Load(IO.Path.Combine(IO.Path.GetTempPath(), "missing.xml")))
+        Assert.ThrowsAny(Of IO.IOException)(Sub() cal.Save(IO.Path.Combine(IO.Path.GetTempPath(), "missing", "calendar.dll")))
     End Sub
 
     <Fact>

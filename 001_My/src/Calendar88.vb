@@ -15,11 +15,10 @@ Public Class Calendar88
         Dim sw As System.IO.StreamWriter = Nothing
 
         Try
-            ' Any exception in writing is caught here. Finally still closes the writer.
+            ' Any exception in writing goes on to the caller. Finally still closes the writer.
             sw = New System.IO.StreamWriter(fileName)
             Dim xs As XmlSerializer = New XmlSerializer(GetType(Calendar88))
             xs.Serialize(sw, Me)
-        Catch ex As Exception
         Finally
             If sw IsNot Nothing Then
                 sw.Close()

@@ -137,7 +137,7 @@ Public Class StringProvider
     ''' Ordinal words for days 1 to 31. Index 0 is empty so a day number indexes directly.
     ''' </summary>
     Public NumberStrings As String() = New String() {"", "اول", "دوم", "سوم", "چهارم", "پنجم", "ششم", "هفتم", "هشتم", "نهم", "دهم", "یازدهم", "دوازدهم", "سیزدهم", "چهاردهم", "پانزدهم", "شانزدهم", "هفدهم", "هجدهم", "نوزدهم", "بیستم", "بیست و یکم", "بیست و دوم", "بیست و سوم", _
- "بیست و چهارم", "بیست و پنجم", "بیست و ششم", "بیست و هفدم", "بیست و هشتم", "بیست و نهم", "سی ام", "سی و یکم"}
+ "بیست و چهارم", "بیست و پنجم", "بیست و ششم", "بیست و هفتم", "بیست و هشتم", "بیست و نهم", "سی ام", "سی و یکم"}
 
     ''' <summary>
     ''' Each provider is created once per StringProvider and returned by the read-only properties

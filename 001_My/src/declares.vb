@@ -8,8 +8,8 @@ Module declares
     Public FARSI_LAYOUT As Long = &H4290429
     Public DEFAULT_LAYOUT As Long = &HFFFFFFFF
 
-    Public Declare Function ActivateKeyboardLayout Lib "user32" Alias "ActivateKeyboardLayout" (ByVal HKL As Long, ByVal flags As Long) As Long
-    Public Declare Function GetKeyboardLayout Lib "user32" Alias "GetKeyboardLayout" (ByVal dwLayout As Long) As Long
+    Public Declare Function ActivateKeyboardLayout Lib "user32" Alias "ActivateKeyboardLayout" (ByVal HKL As IntPtr, ByVal flags As UInteger) As IntPtr
+    Public Declare Function GetKeyboardLayout Lib "user32" Alias "GetKeyboardLayout" (ByVal dwLayout As UInteger) As IntPtr
 #End Region
 
 #End Region

@@ -61,18 +61,22 @@ Public NotInheritable Class frmSplash
                         End
                     Case MsgBoxResult.Ok
                         Dim s As IO.FileStream = Nothing
-                        ' CreateNew fails if the file already exists; the outer Catch absorbs that
-                        ' and any other error.
+                        ' CreateNew fails if the file already exists; the outer Catch reports that
+                        ' and any other error. A file left half written is removed.
                         s = New IO.FileStream(DATA_PATH, IO.FileMode.CreateNew)
                         Try
                             s.Write(My.Resources.original_data, 0, My.Resources.original_data.Length)
                         Catch ex As Exception
+                            s.Close()
+                            IO.File.Delete(DATA_PATH)
+                            Throw
                         Finally
                             s.Close()
                         End Try
                 End Select
             End If
-        Catch
+        Catch ex As Exception
+            xMessageBox.Show("ساخت فایل داده ای برنامه با خطا مواجه گردید" & vbCrLf & ex.Message, xMessageBox.Buttons.OKOnly, xMessageBox.Icons.Critical, "خطا در هنگام اجرای برنامه")
         End Try
     End Sub
 

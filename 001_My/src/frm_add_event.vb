@@ -31,9 +31,10 @@ Public Class frm_add_event
             LAST_BACKCOLOR = lbl_sample.BackColor
             LAST_FORECOLOR = lbl_sample.ForeColor
             ' This is reached only after the save succeeds. If anything above throws, the
-            ' remembered colours stay unchanged and the dialog stays open.
+            ' remembered colours stay unchanged, the error is shown and the dialog stays open.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Catch ex As Exception
+            xMessageBox.Show("ذخیره رویداد با خطا مواجه گردید" & vbCrLf & ex.Message, xMessageBox.Buttons.OKOnly, xMessageBox.Icons.Critical, "خطا")
         End Try
     End Sub
 

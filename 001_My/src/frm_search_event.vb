@@ -30,7 +30,7 @@ Public Class frm_search_event
             Next
 
         Catch ex As Exception
-
+            xMessageBox.Show("جستجوی رویدادها با خطا مواجه گردید" & vbCrLf & ex.Message, xMessageBox.Buttons.OKOnly, xMessageBox.Icons.Critical, "خطا")
         End Try
     End Sub
 
