@@ -47,6 +47,8 @@ Public Class frm_MessageBox
         lbl_test.Font = THIS_FONT
 
         Dim TITLE_LENGTH As Integer = lbl_test.Width
+        lbl_test.Font = Nothing
+        THIS_FONT.Dispose()
 
         ' The prompt is measured in Tahoma 8.25, the form's own font, so it matches what
         ' lbl_prompt shows.
@@ -55,6 +57,8 @@ Public Class frm_MessageBox
         lbl_test.Font = THIS_FONT
 
         lbl_prompt_width = lbl_test.Width
+        lbl_test.Font = Nothing
+        THIS_FONT.Dispose()
 
         ' Widen to the measured title width so the prompt area is never narrower than the title.
         If lbl_prompt_width < TITLE_LENGTH Then
