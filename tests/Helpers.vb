@@ -39,7 +39,7 @@ Friend Module Helpers
     End Function
 
     Friend Sub ClickMenu(splash As frmSplash, text As String)
-        splash.__contex_menu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = text).PerformClick()
+        splash.__context_menu.MenuItems.Cast(Of MenuItem)().Single(Function(m) m.Text = text).PerformClick()
     End Sub
 
     ''' <summary>

@@ -5,9 +5,9 @@ Public Class TrayTests
         Dim splash As frmSplash = StartSplash()
         Assert.Equal(Calendar88.GetNowYear(), splash.lblYear.Text)
         Assert.True(splash.__notify_icon.Visible)
-        Assert.Same(splash.__contex_menu, splash.__notify_icon.ContextMenu)
+        Assert.Same(splash.__context_menu, splash.__notify_icon.ContextMenu)
         Assert.Equal({"نمایش تقویم", "رویدادهای امروز", "رویدادهای فردا", "رویدادهای دیروز", "دفترچه تلفن", "درباره", "خروج"},
-                     splash.__contex_menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
+                     splash.__context_menu.MenuItems.Cast(Of MenuItem)().Select(Function(m) m.Text))
     End Sub
 
     <Fact>

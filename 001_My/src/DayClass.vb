@@ -60,13 +60,13 @@ Public Class DayClass
         End Set
     End Property
 
-    Private _HijtiYear As Integer
+    Private _HijriYear As Integer
     Public Property HijriYear() As Integer
         Get
-            Return _HijtiYear
+            Return _HijriYear
         End Get
         Set(ByVal value As Integer)
-            _HijtiYear = value
+            _HijriYear = value
         End Set
     End Property
 

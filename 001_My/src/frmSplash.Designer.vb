@@ -77,5 +77,5 @@ Partial Class frmSplash
     Friend WithEvents tmr_transparent As System.Windows.Forms.Timer
     Friend WithEvents lblYear As System.Windows.Forms.Label
     Friend WithEvents __notify_icon As System.Windows.Forms.NotifyIcon
-    Friend WithEvents __contex_menu As System.Windows.Forms.ContextMenu
+    Friend WithEvents __context_menu As System.Windows.Forms.ContextMenu
 End Class

@@ -11,16 +11,16 @@ Public NotInheritable Class frmSplash
     Private Sub frmSplash_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         lblYear.Text = Calendar88.GetNowYear()
         InitData()
-        __contex_menu = New ContextMenu()
-        __contex_menu.MenuItems.Add("نمایش تقویم", AddressOf Context_ShowCalendar)
-        __contex_menu.MenuItems.Add("رویدادهای امروز", AddressOf Context_ShowTodayEvents)
-        __contex_menu.MenuItems.Add("رویدادهای فردا", AddressOf Context_ShowTomorrowEvents)
-        __contex_menu.MenuItems.Add("رویدادهای دیروز", AddressOf Context_ShowYesterdayEvents)
-        __contex_menu.MenuItems.Add("دفترچه تلفن", AddressOf Context_ShowPhonebook)
-        __contex_menu.MenuItems.Add("درباره", AddressOf Context_About)
-        __contex_menu.MenuItems.Add("خروج", AddressOf Context_End)
+        __context_menu = New ContextMenu()
+        __context_menu.MenuItems.Add("نمایش تقویم", AddressOf Context_ShowCalendar)
+        __context_menu.MenuItems.Add("رویدادهای امروز", AddressOf Context_ShowTodayEvents)
+        __context_menu.MenuItems.Add("رویدادهای فردا", AddressOf Context_ShowTomorrowEvents)
+        __context_menu.MenuItems.Add("رویدادهای دیروز", AddressOf Context_ShowYesterdayEvents)
+        __context_menu.MenuItems.Add("دفترچه تلفن", AddressOf Context_ShowPhonebook)
+        __context_menu.MenuItems.Add("درباره", AddressOf Context_About)
+        __context_menu.MenuItems.Add("خروج", AddressOf Context_End)
         __notify_icon = New NotifyIcon(components) With {.Icon = My.Resources.Calendar1, _
-                                                         .ContextMenu = __contex_menu, _
+                                                         .ContextMenu = __context_menu, _
                                                          .Visible = True}
     End Sub
     Private Sub splash_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
