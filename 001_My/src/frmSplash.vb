@@ -60,10 +60,9 @@ Public NotInheritable Class frmSplash
                     Case MsgBoxResult.Cancel
                         End
                     Case MsgBoxResult.Ok
-                        Dim s As IO.FileStream = Nothing
                         ' CreateNew fails if the file already exists; the outer Catch reports that
                         ' and any other error. A file left half written is removed.
-                        s = New IO.FileStream(DATA_PATH, IO.FileMode.CreateNew)
+                        Dim s As New IO.FileStream(DATA_PATH, IO.FileMode.CreateNew)
                         Try
                             s.Write(My.Resources.original_data, 0, My.Resources.original_data.Length)
                         Catch ex As Exception
@@ -168,10 +167,7 @@ Public NotInheritable Class frmSplash
         __notify_icon.ShowBalloonTip(0)
     End Sub
     Private Sub Context_ShowTomorrowEvents()
-        Dim retval As String = ""
-        Dim theDay As DateTime = Today
-        theDay = theDay.AddDays(1)
-        retval = GetEvents(theDay)
+        Dim retval As String = GetEvents(Today.AddDays(1))
         __notify_icon.BalloonTipTitle = "فردا"
         If retval.Length Then
             __notify_icon.BalloonTipText = retval
@@ -181,10 +177,7 @@ Public NotInheritable Class frmSplash
         __notify_icon.ShowBalloonTip(0)
     End Sub
     Private Sub Context_ShowYesterdayEvents()
-        Dim s As String = ""
-        Dim theDay As Date = Today
-        theDay = theDay.AddDays(-1)
-        s = GetEvents(theDay)
+        Dim s As String = GetEvents(Today.AddDays(-1))
         __notify_icon.BalloonTipTitle = "دیروز"
         If s.Length Then
             __notify_icon.BalloonTipText = s
